@@ -69,6 +69,7 @@ ERR_BtnRef_Click:
         Dim wOK As Integer
         Dim fi As VWFILEINFO
         wOK = VWSoundGetFileInfo(soundHandle, fi)
+        VWSoundClose(soundHandle)
 
         Dim m_ntotaltime As Int32
         ' Division with / is floating point, and the result is rounded into Int32. For example,

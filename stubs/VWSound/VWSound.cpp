@@ -1,5 +1,5 @@
 // Stand-in for the Windows library VWSound.dll, built as libVWSound.so, where Mono's DllImport
-// of "VWSound.dll" finds it. It holds only the two functions that Form1 calls, and hands the
+// of "VWSound.dll" finds it. It holds only the three functions that Form1 calls, and hands the
 // reading of a WAV, MP3 or WMA file's audio properties on to TagLib.
 #include <cstdint>
 #include <string>
@@ -14,9 +14,15 @@ struct VWFILEINFO {
   int32_t BitsPerSec, SamplesPerSec, BitsPerSample, Channels, FormatTag, bVBR;
 };
 
-// Reads the file at once; the handle holds its VWFILEINFO. Null where TagLib reads no audio
-// properties, or where a WMA file's content is protected.
-extern "C" VWFILEINFO *VWSoundOpen(const char16_t *filename, int64_t nstart, int64_t nend, void *hwnd) {
+// An open sound: its file stays open until VWSoundClose.
+struct VWSOUND {
+  TagLib::FileRef file;
+  VWFILEINFO info;
+};
+
+// Opens the file and reads its VWFILEINFO at once. Null where TagLib reads no audio properties,
+// or where a WMA file's content is protected.
+extern "C" VWSOUND *VWSoundOpen(const char16_t *filename, int64_t nstart, int64_t nend, void *hwnd) {
   std::u16string name(filename);
   TagLib::String path(TagLib::ByteVector(reinterpret_cast<const char *>(name.data()), name.size() * 2),
                       TagLib::String::UTF16LE);
@@ -46,12 +52,19 @@ extern "C" VWFILEINFO *VWSoundOpen(const char16_t *filename, int64_t nstart, int
     int codec = wma->audioProperties()->codec();
     info.FormatTag = codec ? 0x15F + codec : 0;
   }
-  return new VWFILEINFO(info);
+  return new VWSOUND{file, info};
 }
 
 // Fills fileinfo from the handle; fills nothing for a null handle.
-extern "C" int32_t VWSoundGetFileInfo(const VWFILEINFO *handle, VWFILEINFO *fileinfo) {
+extern "C" int32_t VWSoundGetFileInfo(const VWSOUND *handle, VWFILEINFO *fileinfo) {
   if (!handle) return 0;
-  *fileinfo = *handle;
+  *fileinfo = handle->info;
+  return 1;
+}
+
+// Closes the file and frees the handle; does nothing for a null handle.
+extern "C" int32_t VWSoundClose(VWSOUND *handle) {
+  if (!handle) return 0;
+  delete handle;
   return 1;
 }

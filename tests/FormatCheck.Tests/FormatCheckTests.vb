@@ -70,11 +70,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ChoosingAgainShowsMonoVbrMp3()
+    Public Sub ChoosingAgainShowsMonoVbrMp3AndLeavesNoFileOpen()
         Using form As New FormatCheck.Form1()
             Choose(form, Data("stereo.wav"))
+            Dim openFiles As Integer = Directory.GetFileSystemEntries("/proc/self/fd").Length
             Choose(form, Data("mono-vbr.mp3"))
             Assert.Equal({"mono-vbr.mp3", "00:00:01", "15", "16", "0", "モノラル", "不明", "On"}, Labels(form))
+            Assert.Equal(openFiles, Directory.GetFileSystemEntries("/proc/self/fd").Length)
         End Using
     End Sub
 
