@@ -109,7 +109,7 @@ ERR_BtnRef_Click:
 
 ERR_OpenFileDialogFile_FileOk:
         ' VBメッセージボックス
-        MsgBox("このファイルは再生できません。コンテンツに保護が設定されている可能性があります。", 262144 Or 65536, "フォーマットの確認")
+        MsgBox("このファイルは再生できません。コンテンツに保護が設定されている可能性があります。", MB_TOPMOST Or MsgBoxStyle.MsgBoxSetForeground, "フォーマットの確認")
         ' フォームの最小化
         WindowState = FormWindowState.Minimized
         ' フォームのインスタンスを生成
