@@ -71,12 +71,12 @@ ERR_BtnRef_Click:
         wOK = VWSoundGetFileInfo(soundHandle, fi)
         VWSoundClose(soundHandle)
 
-        Dim m_ntotaltime As Int32
+        Dim totalSeconds As Int32
         ' Division with / is floating point, and the result is rounded into Int32. For example,
         ' 441000 / 44100 = 10 is shown as 00:00:10. A zero sample rate makes the conversion
         ' overflow, which jumps to the error handler.
-        m_ntotaltime = fi.TotalTime / fi.SamplesPerSec
-        Dim totalSpan As TimeSpan = TimeSpan.FromSeconds(m_ntotaltime)
+        totalSeconds = fi.TotalTime / fi.SamplesPerSec
+        Dim totalSpan As TimeSpan = TimeSpan.FromSeconds(totalSeconds)
         LblTotalTime.Text = totalSpan.ToString
         ' Dividing by 1000 gives kbps for the label, so 128000 is shown as 128.
         LblBitPerSec.Text = CStr(fi.BitsPerSec / 1000)
