@@ -66,9 +66,8 @@ ERR_BtnRef_Click:
         ' VWSoundOpenを利用してhandleを取得 
         Dim soundHandle As IntPtr = VWSoundOpen(filePath, 0, 0, Me.Handle)
 
-        Dim wOK As Integer
         Dim fi As VWFILEINFO
-        wOK = VWSoundGetFileInfo(soundHandle, fi)
+        VWSoundGetFileInfo(soundHandle, fi)
         VWSoundClose(soundHandle)
 
         Dim totalSeconds As Int32
